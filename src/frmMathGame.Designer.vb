@@ -98,7 +98,7 @@ Partial Class frmMathGame
         Me.lblEquals.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Regular)
         Me.lblEquals.Location = New System.Drawing.Point(134, 40)
         Me.lblEquals.Name = "lblEquals"
-        Me.lblEquals.Size = New System.Drawing.Size(27, 29)
+        Me.lblEquals.Size = New System.Drawing.Size(27, 46)
         Me.lblEquals.Text = "="
         '
         'lblNumber2
@@ -114,7 +114,7 @@ Partial Class frmMathGame
         Me.lblOperator.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Regular)
         Me.lblOperator.Location = New System.Drawing.Point(57, 40)
         Me.lblOperator.Name = "lblOperator"
-        Me.lblOperator.Size = New System.Drawing.Size(27, 29)
+        Me.lblOperator.Size = New System.Drawing.Size(27, 46)
         Me.lblOperator.Text = "+"
         '
         'lblNumber1
