@@ -13,9 +13,9 @@ Public Class MathGameTests
         Dim closer As New Timer()
         closer.Interval = 50
         AddHandler closer.Tick, Sub()
-                                    For Each shown As Form In Application.OpenForms
-                                        If Not TypeOf shown Is frmMathGame Then
-                                            shown.Close()
+                                    For Each dialog As Form In Application.OpenForms
+                                        If Not TypeOf dialog Is frmMathGame Then
+                                            dialog.Close()
                                             closed += 1
                                             Exit For
                                         End If
