@@ -41,7 +41,7 @@ Public Class frmMathGame
         Try
             'If successful conversion, save it to the UserResponse variable
             UserResponse = TextBox1.Text
-        Catch Ex As InvalidCastException
+        Catch Ex As Exception When TypeOf Ex Is InvalidCastException OrElse TypeOf Ex Is OverflowException
             MsgBox("Sorry, you need to enter a number!", MsgBoxStyle.Critical, Nothing)
             ' A non-numeric entry is not counted, so the attempt total covers only numeric
             ' answers.
